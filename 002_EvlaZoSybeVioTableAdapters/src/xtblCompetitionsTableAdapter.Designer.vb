@@ -1,0 +1,576 @@
+Option Strict Off
+Option Explicit On
+
+
+'''<summary>
+'''Represents the connection and commands used to retrieve and save data.
+'''</summary>
+<Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.ComponentModel.DataObjectAttribute(true),  _
+ Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+    ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+Public Class xtblCompetitionsTableAdapter
+    Inherits Global.System.ComponentModel.Component
+    
+    Private WithEvents _adapter As Global.MySql.Data.MySqlClient.MySqlDataAdapter
+    
+    Private _connection As Global.MySql.Data.MySqlClient.MySqlConnection
+    
+    Private _transaction As Global.MySql.Data.MySqlClient.MySqlTransaction
+    
+    Private _commandCollection() As Global.MySql.Data.MySqlClient.MySqlCommand
+    
+    Private _clearBeforeFill As Boolean
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.ClearBeforeFill = true
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Friend ReadOnly Property Adapter() As Global.MySql.Data.MySqlClient.MySqlDataAdapter
+        Get
+            If (Me._adapter Is Nothing) Then
+                Me.InitAdapter
+            End If
+            Return Me._adapter
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Property Connection() As Global.MySql.Data.MySqlClient.MySqlConnection
+        Get
+            If (Me._connection Is Nothing) Then
+                Me.InitConnection
+            End If
+            Return Me._connection
+        End Get
+        Set
+            Me._connection = value
+            If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                Me.Adapter.InsertCommand.Connection = value
+            End If
+            If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                Me.Adapter.DeleteCommand.Connection = value
+            End If
+            If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                Me.Adapter.UpdateCommand.Connection = value
+            End If
+            Dim i As Integer = 0
+            Do While (i < Me.CommandCollection.Length)
+                If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                    CType(Me.CommandCollection(i),Global.MySql.Data.MySqlClient.MySqlCommand).Connection = value
+                End If
+                i = (i + 1)
+            Loop
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Property Transaction() As Global.MySql.Data.MySqlClient.MySqlTransaction
+        Get
+            Return Me._transaction
+        End Get
+        Set
+            Me._transaction = value
+            Dim i As Integer = 0
+            Do While (i < Me.CommandCollection.Length)
+                Me.CommandCollection(i).Transaction = Me._transaction
+                i = (i + 1)
+            Loop
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                Me.Adapter.DeleteCommand.Transaction = Me._transaction
+            End If
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                Me.Adapter.InsertCommand.Transaction = Me._transaction
+            End If
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                Me.Adapter.UpdateCommand.Transaction = Me._transaction
+            End If
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected ReadOnly Property CommandCollection() As Global.MySql.Data.MySqlClient.MySqlCommand()
+        Get
+            If (Me._commandCollection Is Nothing) Then
+                Me.InitCommandCollection
+            End If
+            Return Me._commandCollection
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Property ClearBeforeFill() As Boolean
+        Get
+            Return Me._clearBeforeFill
+        End Get
+        Set
+            Me._clearBeforeFill = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitAdapter()
+        Me._adapter = New Global.MySql.Data.MySqlClient.MySqlDataAdapter()
+        Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+        tableMapping.SourceTable = "Table"
+        tableMapping.DataSetTable = "xtblCompetitions"
+        tableMapping.ColumnMappings.Add("xCompetitionID", "xCompetitionID")
+        tableMapping.ColumnMappings.Add("Competition", "Competition")
+        tableMapping.ColumnMappings.Add("CompetitionDate", "CompetitionDate")
+        tableMapping.ColumnMappings.Add("CompetitionYear", "CompetitionYear")
+        tableMapping.ColumnMappings.Add("CompPage", "CompPage")
+        tableMapping.ColumnMappings.Add("CompDraw", "CompDraw")
+        Me._adapter.TableMappings.Add(tableMapping)
+        Me._adapter.DeleteCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
+        Me._adapter.DeleteCommand.Connection = Me.Connection
+        Me._adapter.DeleteCommand.CommandText = "DELETE FROM `xtblCompetitions` WHERE ((`xCompetitionID` = @Original_xCompetition"& _ 
+            "ID) AND (`Competition` = @Original_Competition) AND (`CompetitionDate` = @Origin"& _ 
+            "al_CompetitionDate) AND (`CompetitionYear` = @Original_CompetitionYear) AND ((@I"& _ 
+            "sNull_CompPage = 1 AND `CompPage` IS NULL) OR (`CompPage` = @Original_CompPage))"& _ 
+            " AND ((@IsNull_CompDraw = 1 AND `CompDraw` IS NULL) OR (`CompDraw` = @Original_C"& _ 
+            "ompDraw)))"
+        Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+        Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_xCompetitionID"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "xCompetitionID"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_Competition"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Competition"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_CompetitionDate"
+        param.DbType = Global.System.Data.DbType.Date
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Date
+        param.IsNullable = true
+        param.SourceColumn = "CompetitionDate"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_CompetitionYear"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "CompetitionYear"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@IsNull_CompPage"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "CompPage"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        param.SourceColumnNullMapping = true
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_CompPage"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "CompPage"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@IsNull_CompDraw"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "CompDraw"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        param.SourceColumnNullMapping = true
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_CompDraw"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "CompDraw"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        Me._adapter.InsertCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
+        Me._adapter.InsertCommand.Connection = Me.Connection
+        Me._adapter.InsertCommand.CommandText = "INSERT INTO `xtblCompetitions` (`Competition`, `CompetitionDate`, `CompetitionYea"& _ 
+            "r`, `CompPage`, `CompDraw`) VALUES (@Competition, @CompetitionDate, @Competition"& _ 
+            "Year, @CompPage, @CompDraw)"
+        Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Competition"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Competition"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@CompetitionDate"
+        param.DbType = Global.System.Data.DbType.Date
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Date
+        param.IsNullable = true
+        param.SourceColumn = "CompetitionDate"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@CompetitionYear"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "CompetitionYear"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@CompPage"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "CompPage"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@CompDraw"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "CompDraw"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        Me._adapter.UpdateCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
+        Me._adapter.UpdateCommand.Connection = Me.Connection
+        Me._adapter.UpdateCommand.CommandText = "UPDATE `xtblCompetitions` SET `Competition` = @Competition, `CompetitionDate` = @"& _ 
+            "CompetitionDate, `CompetitionYear` = @CompetitionYear, `CompPage` = @CompPage, `"& _ 
+            "CompDraw` = @CompDraw WHERE ((`xCompetitionID` = @Original_xCompetitionID) AND ("& _ 
+            "`Competition` = @Original_Competition) AND (`CompetitionDate` = @Original_Compet"& _ 
+            "itionDate) AND (`CompetitionYear` = @Original_CompetitionYear) AND ((@IsNull_Com"& _ 
+            "pPage = 1 AND `CompPage` IS NULL) OR (`CompPage` = @Original_CompPage)) AND ((@I"& _ 
+            "sNull_CompDraw = 1 AND `CompDraw` IS NULL) OR (`CompDraw` = @Original_CompDraw)"& _ 
+            "))"
+        Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Competition"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Competition"
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@CompetitionDate"
+        param.DbType = Global.System.Data.DbType.Date
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Date
+        param.IsNullable = true
+        param.SourceColumn = "CompetitionDate"
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@CompetitionYear"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "CompetitionYear"
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@CompPage"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "CompPage"
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@CompDraw"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "CompDraw"
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_xCompetitionID"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "xCompetitionID"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_Competition"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Competition"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_CompetitionDate"
+        param.DbType = Global.System.Data.DbType.Date
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Date
+        param.IsNullable = true
+        param.SourceColumn = "CompetitionDate"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_CompetitionYear"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "CompetitionYear"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@IsNull_CompPage"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "CompPage"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        param.SourceColumnNullMapping = true
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_CompPage"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "CompPage"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@IsNull_CompDraw"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "CompDraw"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        param.SourceColumnNullMapping = true
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_CompDraw"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "CompDraw"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitConnection()
+        Me._connection = New Global.MySql.Data.MySqlClient.MySqlConnection()
+        Me._connection.ConnectionString = My.MySettings.Default.EvlaZoWeb
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(0) {}
+        Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
+        Me._commandCollection(0).Connection = Me.Connection
+        Me._commandCollection(0).CommandText = "SELECT `xCompetitionID`, `Competition`, `CompetitionDate`, `CompetitionYear`, `Co"& _ 
+            "mpPage`, `CompDraw` FROM `xtblCompetitions`"
+        Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+    Public Overloads Overridable Function Fill(ByVal dataTable As SybeVio.xtblCompetitionsDataTable) As Integer
+        Me.Adapter.SelectCommand = Me.CommandCollection(0)
+        If (Me.ClearBeforeFill = true) Then
+            dataTable.Clear
+        End If
+        Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+        Return returnValue
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+    Public Overloads Overridable Function GetData() As SybeVio.xtblCompetitionsDataTable
+        Me.Adapter.SelectCommand = Me.CommandCollection(0)
+        Dim dataTable As SybeVio.xtblCompetitionsDataTable = New SybeVio.xtblCompetitionsDataTable()
+        Me.Adapter.Fill(dataTable)
+        Return dataTable
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Overloads Overridable Function Update(ByVal dataTable As SybeVio.xtblCompetitionsDataTable) As Integer
+        Return Me.Adapter.Update(dataTable)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Overloads Overridable Function Update(ByVal dataSet As SybeVio) As Integer
+        Return Me.Adapter.Update(dataSet, "xtblCompetitions")
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+        Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+        Return Me.Adapter.Update(dataRows)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, true)>  _
+    Public Overloads Overridable Function Delete(ByVal Original_xCompetitionID As Integer, ByVal Original_Competition As String, ByVal Original_CompetitionDate As Date, ByVal Original_CompetitionYear As Integer, ByVal Original_CompPage As String, ByVal Original_CompDraw As String) As Integer
+        Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_xCompetitionID,Integer)
+        If (Original_Competition Is Nothing) Then
+            Throw New Global.System.ArgumentNullException("Original_Competition")
+        Else
+            Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_Competition,String)
+        End If
+        Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_CompetitionDate,Date)
+        Me.Adapter.DeleteCommand.Parameters(3).Value = CType(Original_CompetitionYear,Integer)
+        If (Original_CompPage Is Nothing) Then
+            Me.Adapter.DeleteCommand.Parameters(4).Value = CType(1,Object)
+            Me.Adapter.DeleteCommand.Parameters(5).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.DeleteCommand.Parameters(4).Value = CType(0,Object)
+            Me.Adapter.DeleteCommand.Parameters(5).Value = CType(Original_CompPage,String)
+        End If
+        If (Original_CompDraw Is Nothing) Then
+            Me.Adapter.DeleteCommand.Parameters(6).Value = CType(1,Object)
+            Me.Adapter.DeleteCommand.Parameters(7).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.DeleteCommand.Parameters(6).Value = CType(0,Object)
+            Me.Adapter.DeleteCommand.Parameters(7).Value = CType(Original_CompDraw,String)
+        End If
+        Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
+        If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                    <> Global.System.Data.ConnectionState.Open) Then
+            Me.Adapter.DeleteCommand.Connection.Open
+        End If
+        Try 
+            Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
+            Return returnValue
+        Finally
+            If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                Me.Adapter.DeleteCommand.Connection.Close
+            End If
+        End Try
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+    Public Overloads Overridable Function Insert(ByVal Competition As String, ByVal CompetitionDate As Date, ByVal CompetitionYear As Integer, ByVal CompPage As String, ByVal CompDraw As String) As Integer
+        If (Competition Is Nothing) Then
+            Throw New Global.System.ArgumentNullException("Competition")
+        Else
+            Me.Adapter.InsertCommand.Parameters(0).Value = CType(Competition,String)
+        End If
+        Me.Adapter.InsertCommand.Parameters(1).Value = CType(CompetitionDate,Date)
+        Me.Adapter.InsertCommand.Parameters(2).Value = CType(CompetitionYear,Integer)
+        If (CompPage Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.InsertCommand.Parameters(3).Value = CType(CompPage,String)
+        End If
+        If (CompDraw Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(4).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.InsertCommand.Parameters(4).Value = CType(CompDraw,String)
+        End If
+        Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+        If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                    <> Global.System.Data.ConnectionState.Open) Then
+            Me.Adapter.InsertCommand.Connection.Open
+        End If
+        Try 
+            Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+            Return returnValue
+        Finally
+            If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                Me.Adapter.InsertCommand.Connection.Close
+            End If
+        End Try
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+    Public Overloads Overridable Function Update(ByVal Competition As String, ByVal CompetitionDate As Date, ByVal CompetitionYear As Integer, ByVal CompPage As String, ByVal CompDraw As String, ByVal Original_xCompetitionID As Integer, ByVal Original_Competition As String, ByVal Original_CompetitionDate As Date, ByVal Original_CompetitionYear As Integer, ByVal Original_CompPage As String, ByVal Original_CompDraw As String) As Integer
+        If (Competition Is Nothing) Then
+            Throw New Global.System.ArgumentNullException("Competition")
+        Else
+            Me.Adapter.UpdateCommand.Parameters(0).Value = CType(Competition,String)
+        End If
+        Me.Adapter.UpdateCommand.Parameters(1).Value = CType(CompetitionDate,Date)
+        Me.Adapter.UpdateCommand.Parameters(2).Value = CType(CompetitionYear,Integer)
+        If (CompPage Is Nothing) Then
+            Me.Adapter.UpdateCommand.Parameters(3).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.UpdateCommand.Parameters(3).Value = CType(CompPage,String)
+        End If
+        If (CompDraw Is Nothing) Then
+            Me.Adapter.UpdateCommand.Parameters(4).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.UpdateCommand.Parameters(4).Value = CType(CompDraw,String)
+        End If
+        Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Original_xCompetitionID,Integer)
+        If (Original_Competition Is Nothing) Then
+            Throw New Global.System.ArgumentNullException("Original_Competition")
+        Else
+            Me.Adapter.UpdateCommand.Parameters(6).Value = CType(Original_Competition,String)
+        End If
+        Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Original_CompetitionDate,Date)
+        Me.Adapter.UpdateCommand.Parameters(8).Value = CType(Original_CompetitionYear,Integer)
+        If (Original_CompPage Is Nothing) Then
+            Me.Adapter.UpdateCommand.Parameters(9).Value = CType(1,Object)
+            Me.Adapter.UpdateCommand.Parameters(10).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.UpdateCommand.Parameters(9).Value = CType(0,Object)
+            Me.Adapter.UpdateCommand.Parameters(10).Value = CType(Original_CompPage,String)
+        End If
+        If (Original_CompDraw Is Nothing) Then
+            Me.Adapter.UpdateCommand.Parameters(11).Value = CType(1,Object)
+            Me.Adapter.UpdateCommand.Parameters(12).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.UpdateCommand.Parameters(11).Value = CType(0,Object)
+            Me.Adapter.UpdateCommand.Parameters(12).Value = CType(Original_CompDraw,String)
+        End If
+        Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
+        If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                    <> Global.System.Data.ConnectionState.Open) Then
+            Me.Adapter.UpdateCommand.Connection.Open
+        End If
+        Try 
+            Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+            Return returnValue
+        Finally
+            If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                Me.Adapter.UpdateCommand.Connection.Close
+            End If
+        End Try
+    End Function
+End Class
