@@ -5,66 +5,6 @@ Option Explicit On
 Partial Public Class TEMSDataSet
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class qryCompetitionClubsRow
-        Inherits Global.System.Data.DataRow
-        
-        Private tableqryCompetitionClubs As qryCompetitionClubsDataTable
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CompetitionIDCC() As UInteger
-            Get
-                Try 
-                    Return CType(Me(Me.tableqryCompetitionClubs.CompetitionIDCCColumn),UInteger)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompetitionIDCC' in table 'qryCompetitionClubs' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableqryCompetitionClubs.CompetitionIDCCColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ClubName() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableqryCompetitionClubs.ClubNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ClubName' in table 'qryCompetitionClubs' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableqryCompetitionClubs.ClubNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsCompetitionIDCCNull() As Boolean
-            Return Me.IsNull(Me.tableqryCompetitionClubs.CompetitionIDCCColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetCompetitionIDCCNull()
-            Me(Me.tableqryCompetitionClubs.CompetitionIDCCColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsClubNameNull() As Boolean
-            Return Me.IsNull(Me.tableqryCompetitionClubs.ClubNameColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetClubNameNull()
-            Me(Me.tableqryCompetitionClubs.ClubNameColumn) = Global.System.Convert.DBNull
-        End Sub
-    End Class
-    
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>

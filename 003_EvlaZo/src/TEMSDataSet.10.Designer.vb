@@ -62,6 +62,25 @@ Partial Public Class TEMSDataSet
         Public Sub SetClubNameNull()
             Me(Me.tabletblClubList.ClubNameColumn) = Global.System.Convert.DBNull
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblClubList = CType(Me.Table,tblClubListDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ClubListID() As Integer
+            Get
+                Return CType(Me(Me.tabletblClubList.ClubListIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tabletblClubList.ClubListIDColumn) = value
+            End Set
+        End Property
+        
     End Class
     
     '''<summary>

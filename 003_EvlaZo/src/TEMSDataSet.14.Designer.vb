@@ -556,6 +556,234 @@ Partial Public Class TEMSDataSet
             Return Me.IsNull(Me.tabletblImport.ARACrewIDColumn)
         End Function
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblImport = CType(Me.Table,tblImportDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ImportID() As UInteger
+            Get
+                Return CType(Me(Me.tabletblImport.ImportIDColumn),UInteger)
+            End Get
+            Set
+                Me(Me.tabletblImport.ImportIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CompetitionID() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.CompetitionIDColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompetitionID' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.CompetitionIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CompetitionYear() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.CompetitionYearColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompetitionYear' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.CompetitionYearColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Imported() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.ImportedColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Imported' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.ImportedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NumberRowers() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.NumberRowersColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumberRowers' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.NumberRowersColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Sculling() As ULong
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.ScullingColumn),ULong)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sculling' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.ScullingColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CoxedEvent() As ULong
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.CoxedEventColumn),ULong)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CoxedEvent' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.CoxedEventColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Gender() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.GenderColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Gender' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.GenderColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property EventType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.EventTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EventType' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.EventTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MaxAge() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.MaxAgeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MaxAge' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.MaxAgeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SubCat() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.SubCatColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SubCat' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.SubCatColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MinAge() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.MinAgeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MinAge' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.MinAgeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ARACrewStatus() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.ARACrewStatusColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ARACrewStatus' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.ARACrewStatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Lightweight() As ULong
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.LightweightColumn),ULong)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Lightweight' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.LightweightColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property BespokeClassification() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletblImport.BespokeClassificationColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BespokeClassification' in table 'tblImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletblImport.BespokeClassificationColumn) = value
+            End Set
+        End Property
+        
     End Class
     
 End Class

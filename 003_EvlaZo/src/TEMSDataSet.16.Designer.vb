@@ -566,6 +566,97 @@ Partial Public Class TEMSDataSet
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property BoatingPermissionClubIndex() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableqryImport.BoatingPermissionClubIndexColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BoatingPermissionClubIndex' in table 'qryImport' is DBNull.",  _
+                            e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableqryImport.BoatingPermissionClubIndexColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Composite() As ULong
+            Get
+                Try 
+                    Return CType(Me(Me.tableqryImport.CompositeColumn),ULong)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Composite' in table 'qryImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableqryImport.CompositeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CrewNotes() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableqryImport.CrewNotesColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CrewNotes' in table 'qryImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableqryImport.CrewNotesColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RowingPointsNo() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tableqryImport.RowingPointsNoColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RowingPointsNo' in table 'qryImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableqryImport.RowingPointsNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ScullingPointsNo() As UInteger
+            Get
+                Try 
+                    Return CType(Me(Me.tableqryImport.ScullingPointsNoColumn),UInteger)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ScullingPointsNo' in table 'qryImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableqryImport.ScullingPointsNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MembershipNoPre() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableqryImport.MembershipNoPreColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MembershipNoPre' in table 'qryImport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableqryImport.MembershipNoPreColumn) = value
+            End Set
+        End Property
+        
     End Class
     
 End Class

@@ -581,4 +581,208 @@ Partial Public Class TEMSDataSet
         Me.relationCompetitionIDRL = Me.Relations("CompetitionIDRL")
     End Sub
     
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Sub InitClass()
+        Me.DataSetName = "TEMSDataSet"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/TEMSDataSet.xsd"
+        Me.EnforceConstraints = True
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tabletblClubList = New tblClubListDataTable()
+        MyBase.Tables.Add(Me.tabletblClubList)
+        Me.tabletblCompetitionClubs = New tblCompetitionClubsDataTable()
+        MyBase.Tables.Add(Me.tabletblCompetitionClubs)
+        Me.tabletblCompetitions = New tblCompetitionsDataTable()
+        MyBase.Tables.Add(Me.tabletblCompetitions)
+        Me.tabletblCrewList = New tblCrewListDataTable()
+        MyBase.Tables.Add(Me.tabletblCrewList)
+        Me.tabletblEventList = New tblEventListDataTable()
+        MyBase.Tables.Add(Me.tabletblEventList)
+        Me.tabletblImport = New tblImportDataTable()
+        MyBase.Tables.Add(Me.tabletblImport)
+        Me.tabletblMembers = New tblMembersDataTable()
+        MyBase.Tables.Add(Me.tabletblMembers)
+        Me.tabletblMembership = New tblMembershipDataTable()
+        MyBase.Tables.Add(Me.tabletblMembership)
+        Me.tabletblSAContact = New tblSAContactDataTable()
+        MyBase.Tables.Add(Me.tabletblSAContact)
+        Me.tabletblSeats = New tblSeatsDataTable()
+        MyBase.Tables.Add(Me.tabletblSeats)
+        Me.tableqryExistingCrews = New qryExistingCrewsDataTable()
+        MyBase.Tables.Add(Me.tableqryExistingCrews)
+        Me.tableqryImport = New qryImportDataTable()
+        MyBase.Tables.Add(Me.tableqryImport)
+        Me.tableqrySeatsSubs = New qrySeatsSubsDataTable()
+        MyBase.Tables.Add(Me.tableqrySeatsSubs)
+        Me.tableqryCrewCount = New qryCrewCountDataTable()
+        MyBase.Tables.Add(Me.tableqryCrewCount)
+        Me.tableqryEntriesCrewCount = New qryEntriesCrewCountDataTable()
+        MyBase.Tables.Add(Me.tableqryEntriesCrewCount)
+        Me.tabletblBreaks = New tblBreaksDataTable()
+        MyBase.Tables.Add(Me.tabletblBreaks)
+        Me.tabletblRaceList = New tblRaceListDataTable()
+        MyBase.Tables.Add(Me.tabletblRaceList)
+        Me.tabletblCompetitionSponsors = New tblCompetitionSponsorsDataTable()
+        MyBase.Tables.Add(Me.tabletblCompetitionSponsors)
+        Me.tabletblSponsors = New tblSponsorsDataTable()
+        MyBase.Tables.Add(Me.tabletblSponsors)
+        Me.tabletblTrophies = New tblTrophiesDataTable()
+        MyBase.Tables.Add(Me.tabletblTrophies)
+        Me.tableqryCompetitionSponsors = New qryCompetitionSponsorsDataTable()
+        MyBase.Tables.Add(Me.tableqryCompetitionSponsors)
+        Me.tableqryEST = New qryESTDataTable()
+        MyBase.Tables.Add(Me.tableqryEST)
+        Me.tableqryRaceEvents = New qryRaceEventsDataTable()
+        MyBase.Tables.Add(Me.tableqryRaceEvents)
+        Me.tableqryRaceProgress = New qryRaceProgressDataTable()
+        MyBase.Tables.Add(Me.tableqryRaceProgress)
+        Me.tableqryCompetitionClubs = New qryCompetitionClubsDataTable()
+        MyBase.Tables.Add(Me.tableqryCompetitionClubs)
+        Me.tableqryRaceSchedule = New qryRaceScheduleDataTable()
+        MyBase.Tables.Add(Me.tableqryRaceSchedule)
+        Me.tableqryCrewDetails = New qryCrewDetailsDataTable()
+        MyBase.Tables.Add(Me.tableqryCrewDetails)
+        Me.tableqryCompetitorDetails = New qryCompetitorDetailsDataTable()
+        MyBase.Tables.Add(Me.tableqryCompetitorDetails)
+        Me.tabletblUsers = New tblUsersDataTable()
+        MyBase.Tables.Add(Me.tabletblUsers)
+        Me.tablextblCompetitions = New xtblCompetitionsDataTable()
+        MyBase.Tables.Add(Me.tablextblCompetitions)
+        Me.tableqryNoOppo = New qryNoOppoDataTable()
+        MyBase.Tables.Add(Me.tableqryNoOppo)
+        Me.tableqrySeatsCompetitors = New qrySeatsCompetitorsDataTable()
+        MyBase.Tables.Add(Me.tableqrySeatsCompetitors)
+        Me.tableqryCompSponDate = New qryCompSponDateDataTable()
+        MyBase.Tables.Add(Me.tableqryCompSponDate)
+        Me.tableqryESTDraw = New qryESTDrawDataTable()
+        MyBase.Tables.Add(Me.tableqryESTDraw)
+        Me.tableqryCrewSums = New qryCrewSumsDataTable()
+        MyBase.Tables.Add(Me.tableqryCrewSums)
+        Me.tableqryMembers = New qryMembersDataTable()
+        MyBase.Tables.Add(Me.tableqryMembers)
+        Me.tableqryCrewEvent = New qryCrewEventDataTable()
+        MyBase.Tables.Add(Me.tableqryCrewEvent)
+        Me.tableqryWinnersbyEvent = New qryWinnersbyEventDataTable()
+        MyBase.Tables.Add(Me.tableqryWinnersbyEvent)
+        Me.tableqryCrewSummary = New qryCrewSummaryDataTable()
+        MyBase.Tables.Add(Me.tableqryCrewSummary)
+        Me.tableqryDoubling1 = New qryDoubling1DataTable()
+        MyBase.Tables.Add(Me.tableqryDoubling1)
+        Me.relationCompetitionIDCC = New Global.System.Data.DataRelation("CompetitionIDCC", New Global.System.Data.DataColumn() {Me.tabletblCompetitions.IDColumn}, New Global.System.Data.DataColumn() {Me.tabletblCompetitionClubs.CompetitionIDCCColumn}, False)
+        Me.Relations.Add(Me.relationCompetitionIDCC)
+        Me.relationCompetitionIDCL = New Global.System.Data.DataRelation("CompetitionIDCL", New Global.System.Data.DataColumn() {Me.tabletblCompetitions.IDColumn}, New Global.System.Data.DataColumn() {Me.tabletblCrewList.CompetitionIDColumn}, False)
+        Me.Relations.Add(Me.relationCompetitionIDCL)
+        Me.relationCompetitionIDEL = New Global.System.Data.DataRelation("CompetitionIDEL", New Global.System.Data.DataColumn() {Me.tabletblCompetitions.IDColumn}, New Global.System.Data.DataColumn() {Me.tabletblEventList.CompetitionIDColumn}, False)
+        Me.Relations.Add(Me.relationCompetitionIDEL)
+        Me.relationMembersIDM = New Global.System.Data.DataRelation("MembersIDM", New Global.System.Data.DataColumn() {Me.tabletblMembers.IDColumn}, New Global.System.Data.DataColumn() {Me.tabletblMembership.MembershipIDColumn}, False)
+        Me.Relations.Add(Me.relationMembersIDM)
+        Me.relationCompetitionIDSAC = New Global.System.Data.DataRelation("CompetitionIDSAC", New Global.System.Data.DataColumn() {Me.tabletblCompetitions.IDColumn}, New Global.System.Data.DataColumn() {Me.tabletblSAContact.CompetitionIDColumn}, False)
+        Me.Relations.Add(Me.relationCompetitionIDSAC)
+        Me.relationCrewIDS = New Global.System.Data.DataRelation("CrewIDS", New Global.System.Data.DataColumn() {Me.tabletblCrewList.CrewListIDColumn}, New Global.System.Data.DataColumn() {Me.tabletblSeats.CrewIDColumn}, False)
+        Me.Relations.Add(Me.relationCrewIDS)
+        Me.relationEventIdentifierEL = New Global.System.Data.DataRelation("EventIdentifierEL", New Global.System.Data.DataColumn() {Me.tabletblEventList.EventIdentifierELColumn}, New Global.System.Data.DataColumn() {Me.tabletblCrewList.EventIdentifierColumn}, False)
+        Me.Relations.Add(Me.relationEventIdentifierEL)
+        Me.relationCompetitionID = New Global.System.Data.DataRelation("CompetitionID", New Global.System.Data.DataColumn() {Me.tabletblCompetitions.IDColumn}, New Global.System.Data.DataColumn() {Me.tabletblBreaks.CompetitionIDColumn}, False)
+        Me.Relations.Add(Me.relationCompetitionID)
+        Me.relationCompetitionIDRL = New Global.System.Data.DataRelation("CompetitionIDRL", New Global.System.Data.DataColumn() {Me.tabletblCompetitions.IDColumn}, New Global.System.Data.DataColumn() {Me.tabletblRaceList.CompetitionIDColumn}, False)
+        Me.Relations.Add(Me.relationCompetitionIDRL)
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializetblClubList() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializetblCompetitionClubs() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializetblCompetitions() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializetblCrewList() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializetblEventList() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializetblImport() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializetblMembers() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializetblMembership() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializetblSAContact() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializetblSeats() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializeqryExistingCrews() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializeqryImport() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializeqrySeatsSubs() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializeqryCrewCount() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializeqryEntriesCrewCount() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializetblBreaks() As Boolean
+        Return False
+    End Function
+
 End Class
