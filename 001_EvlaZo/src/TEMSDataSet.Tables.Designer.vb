@@ -4076,7 +4076,6 @@ Partial Public Class TEMSDataSet
             Me.columnRaceListID.AutoIncrementSeed = -1
             Me.columnRaceListID.AutoIncrementStep = -1
             Me.columnRaceListID.AllowDBNull = false
-            Me.columnRaceListID1.AllowDBNull = false
             Me.columnRaceListID.Unique = true
         End Sub
         
