@@ -1206,7 +1206,6 @@ Partial Public Class TEMSDataSet
             Me.columnSponsorIDEL = New Global.System.Data.DataColumn("SponsorIDEL", GetType(UInteger), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSponsorIDEL)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnEventID}, true))
-            Me.columnFinalTime.AllowDBNull = false
             Me.columnEventID.AllowDBNull = false
             Me.columnEventID.Unique = true
         End Sub

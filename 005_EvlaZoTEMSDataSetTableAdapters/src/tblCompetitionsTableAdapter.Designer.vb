@@ -845,14 +845,14 @@ Public Class tblCompetitionsTableAdapter
         End If
         If (p11.HasValue = true) Then
             Me.Adapter.DeleteCommand.Parameters(9).Value = CType(0,Object)
-            Me.Adapter.DeleteCommand.Parameters(10).Value = CType(p11.Value,Date)
+            Me.Adapter.DeleteCommand.Parameters(10).Value = CType(p11.Value,Date).TimeOfDay
         Else
             Me.Adapter.DeleteCommand.Parameters(9).Value = CType(1,Object)
             Me.Adapter.DeleteCommand.Parameters(10).Value = Global.System.DBNull.Value
         End If
         If (p13.HasValue = true) Then
             Me.Adapter.DeleteCommand.Parameters(11).Value = CType(0,Object)
-            Me.Adapter.DeleteCommand.Parameters(12).Value = CType(p13.Value,Date)
+            Me.Adapter.DeleteCommand.Parameters(12).Value = CType(p13.Value,Date).TimeOfDay
         Else
             Me.Adapter.DeleteCommand.Parameters(11).Value = CType(1,Object)
             Me.Adapter.DeleteCommand.Parameters(12).Value = Global.System.DBNull.Value
@@ -933,12 +933,12 @@ Public Class tblCompetitionsTableAdapter
             Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
         End If
         If (p5.HasValue = true) Then
-            Me.Adapter.InsertCommand.Parameters(4).Value = CType(p5.Value,Date)
+            Me.Adapter.InsertCommand.Parameters(4).Value = CType(p5.Value,Date).TimeOfDay
         Else
             Me.Adapter.InsertCommand.Parameters(4).Value = Global.System.DBNull.Value
         End If
         If (p6.HasValue = true) Then
-            Me.Adapter.InsertCommand.Parameters(5).Value = CType(p6.Value,Date)
+            Me.Adapter.InsertCommand.Parameters(5).Value = CType(p6.Value,Date).TimeOfDay
         Else
             Me.Adapter.InsertCommand.Parameters(5).Value = Global.System.DBNull.Value
         End If
@@ -1013,12 +1013,12 @@ Public Class tblCompetitionsTableAdapter
             Me.Adapter.UpdateCommand.Parameters(3).Value = Global.System.DBNull.Value
         End If
         If (p5.HasValue = true) Then
-            Me.Adapter.UpdateCommand.Parameters(4).Value = CType(p5.Value,Date)
+            Me.Adapter.UpdateCommand.Parameters(4).Value = CType(p5.Value,Date).TimeOfDay
         Else
             Me.Adapter.UpdateCommand.Parameters(4).Value = Global.System.DBNull.Value
         End If
         If (p6.HasValue = true) Then
-            Me.Adapter.UpdateCommand.Parameters(5).Value = CType(p6.Value,Date)
+            Me.Adapter.UpdateCommand.Parameters(5).Value = CType(p6.Value,Date).TimeOfDay
         Else
             Me.Adapter.UpdateCommand.Parameters(5).Value = Global.System.DBNull.Value
         End If
@@ -1083,14 +1083,14 @@ Public Class tblCompetitionsTableAdapter
         End If
         If (p23.HasValue = true) Then
             Me.Adapter.UpdateCommand.Parameters(21).Value = CType(0,Object)
-            Me.Adapter.UpdateCommand.Parameters(22).Value = CType(p23.Value,Date)
+            Me.Adapter.UpdateCommand.Parameters(22).Value = CType(p23.Value,Date).TimeOfDay
         Else
             Me.Adapter.UpdateCommand.Parameters(21).Value = CType(1,Object)
             Me.Adapter.UpdateCommand.Parameters(22).Value = Global.System.DBNull.Value
         End If
         If (p25.HasValue = true) Then
             Me.Adapter.UpdateCommand.Parameters(23).Value = CType(0,Object)
-            Me.Adapter.UpdateCommand.Parameters(24).Value = CType(p25.Value,Date)
+            Me.Adapter.UpdateCommand.Parameters(24).Value = CType(p25.Value,Date).TimeOfDay
         Else
             Me.Adapter.UpdateCommand.Parameters(23).Value = CType(1,Object)
             Me.Adapter.UpdateCommand.Parameters(24).Value = Global.System.DBNull.Value

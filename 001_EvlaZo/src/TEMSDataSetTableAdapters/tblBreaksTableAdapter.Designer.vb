@@ -394,14 +394,14 @@ Namespace TEMSDataSetTableAdapters
             Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_idtblBreaks,Integer)
             If (Original_BreakStart.HasValue = true) Then
                 Me.Adapter.DeleteCommand.Parameters(1).Value = CType(0,Object)
-                Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_BreakStart.Value,Date)
+                Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_BreakStart.Value,Date).TimeOfDay
             Else
                 Me.Adapter.DeleteCommand.Parameters(1).Value = CType(1,Object)
                 Me.Adapter.DeleteCommand.Parameters(2).Value = Global.System.DBNull.Value
             End If
             If (Original_BreakLength.HasValue = true) Then
                 Me.Adapter.DeleteCommand.Parameters(3).Value = CType(0,Object)
-                Me.Adapter.DeleteCommand.Parameters(4).Value = CType(Original_BreakLength.Value,Date)
+                Me.Adapter.DeleteCommand.Parameters(4).Value = CType(Original_BreakLength.Value,Date).TimeOfDay
             Else
                 Me.Adapter.DeleteCommand.Parameters(3).Value = CType(1,Object)
                 Me.Adapter.DeleteCommand.Parameters(4).Value = Global.System.DBNull.Value
@@ -434,12 +434,12 @@ Namespace TEMSDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
         Public Overloads Overridable Function Insert(ByVal BreakStart As Global.System.Nullable(Of Date), ByVal BreakLength As Global.System.Nullable(Of Date), ByVal CompetitionID As Global.System.Nullable(Of UInteger)) As Integer
             If (BreakStart.HasValue = true) Then
-                Me.Adapter.InsertCommand.Parameters(0).Value = CType(BreakStart.Value,Date)
+                Me.Adapter.InsertCommand.Parameters(0).Value = CType(BreakStart.Value,Date).TimeOfDay
             Else
                 Me.Adapter.InsertCommand.Parameters(0).Value = Global.System.DBNull.Value
             End If
             If (BreakLength.HasValue = true) Then
-                Me.Adapter.InsertCommand.Parameters(1).Value = CType(BreakLength.Value,Date)
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(BreakLength.Value,Date).TimeOfDay
             Else
                 Me.Adapter.InsertCommand.Parameters(1).Value = Global.System.DBNull.Value
             End If
@@ -469,12 +469,12 @@ Namespace TEMSDataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
         Public Overloads Overridable Function Update(ByVal BreakStart As Global.System.Nullable(Of Date), ByVal BreakLength As Global.System.Nullable(Of Date), ByVal CompetitionID As Global.System.Nullable(Of UInteger), ByVal Original_idtblBreaks As Integer, ByVal Original_BreakStart As Global.System.Nullable(Of Date), ByVal Original_BreakLength As Global.System.Nullable(Of Date), ByVal Original_CompetitionID As Global.System.Nullable(Of UInteger)) As Integer
             If (BreakStart.HasValue = true) Then
-                Me.Adapter.UpdateCommand.Parameters(0).Value = CType(BreakStart.Value,Date)
+                Me.Adapter.UpdateCommand.Parameters(0).Value = CType(BreakStart.Value,Date).TimeOfDay
             Else
                 Me.Adapter.UpdateCommand.Parameters(0).Value = Global.System.DBNull.Value
             End If
             If (BreakLength.HasValue = true) Then
-                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(BreakLength.Value,Date)
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(BreakLength.Value,Date).TimeOfDay
             Else
                 Me.Adapter.UpdateCommand.Parameters(1).Value = Global.System.DBNull.Value
             End If
@@ -486,14 +486,14 @@ Namespace TEMSDataSetTableAdapters
             Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Original_idtblBreaks,Integer)
             If (Original_BreakStart.HasValue = true) Then
                 Me.Adapter.UpdateCommand.Parameters(4).Value = CType(0,Object)
-                Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Original_BreakStart.Value,Date)
+                Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Original_BreakStart.Value,Date).TimeOfDay
             Else
                 Me.Adapter.UpdateCommand.Parameters(4).Value = CType(1,Object)
                 Me.Adapter.UpdateCommand.Parameters(5).Value = Global.System.DBNull.Value
             End If
             If (Original_BreakLength.HasValue = true) Then
                 Me.Adapter.UpdateCommand.Parameters(6).Value = CType(0,Object)
-                Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Original_BreakLength.Value,Date)
+                Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Original_BreakLength.Value,Date).TimeOfDay
             Else
                 Me.Adapter.UpdateCommand.Parameters(6).Value = CType(1,Object)
                 Me.Adapter.UpdateCommand.Parameters(7).Value = Global.System.DBNull.Value

@@ -1611,7 +1611,7 @@ Namespace TEMSDataSetTableAdapters
                 Me.Adapter.DeleteCommand.Parameters(37).Value = CType(1,Object)
                 Me.Adapter.DeleteCommand.Parameters(38).Value = Global.System.DBNull.Value
             End If
-            Me.Adapter.DeleteCommand.Parameters(39).Value = CType(Original_FinalTime,Date)
+            Me.Adapter.DeleteCommand.Parameters(39).Value = CType(Original_FinalTime,Date).TimeOfDay
             If (Original_TrophyIDEL.HasValue = true) Then
                 Me.Adapter.DeleteCommand.Parameters(40).Value = CType(0,Object)
                 Me.Adapter.DeleteCommand.Parameters(41).Value = CType(Original_TrophyIDEL.Value,UInteger)
@@ -1763,7 +1763,7 @@ Namespace TEMSDataSetTableAdapters
             Else
                 Me.Adapter.InsertCommand.Parameters(18).Value = Global.System.DBNull.Value
             End If
-            Me.Adapter.InsertCommand.Parameters(19).Value = CType(FinalTime,Date)
+            Me.Adapter.InsertCommand.Parameters(19).Value = CType(FinalTime,Date).TimeOfDay
             If (TrophyIDEL.HasValue = true) Then
                 Me.Adapter.InsertCommand.Parameters(20).Value = CType(TrophyIDEL.Value,UInteger)
             Else
@@ -1934,7 +1934,7 @@ Namespace TEMSDataSetTableAdapters
             Else
                 Me.Adapter.UpdateCommand.Parameters(18).Value = Global.System.DBNull.Value
             End If
-            Me.Adapter.UpdateCommand.Parameters(19).Value = CType(FinalTime,Date)
+            Me.Adapter.UpdateCommand.Parameters(19).Value = CType(FinalTime,Date).TimeOfDay
             If (TrophyIDEL.HasValue = true) Then
                 Me.Adapter.UpdateCommand.Parameters(20).Value = CType(TrophyIDEL.Value,UInteger)
             Else
@@ -2079,7 +2079,7 @@ Namespace TEMSDataSetTableAdapters
                 Me.Adapter.UpdateCommand.Parameters(59).Value = CType(1,Object)
                 Me.Adapter.UpdateCommand.Parameters(60).Value = Global.System.DBNull.Value
             End If
-            Me.Adapter.UpdateCommand.Parameters(61).Value = CType(Original_FinalTime,Date)
+            Me.Adapter.UpdateCommand.Parameters(61).Value = CType(Original_FinalTime,Date).TimeOfDay
             If (Original_TrophyIDEL.HasValue = true) Then
                 Me.Adapter.UpdateCommand.Parameters(62).Value = CType(0,Object)
                 Me.Adapter.UpdateCommand.Parameters(63).Value = CType(Original_TrophyIDEL.Value,UInteger)

@@ -1194,7 +1194,7 @@ Namespace TEMSDataSetTableAdapters
             End If
             If (Original_RaceTime.HasValue = true) Then
                 Me.Adapter.DeleteCommand.Parameters(6).Value = CType(0,Object)
-                Me.Adapter.DeleteCommand.Parameters(7).Value = CType(Original_RaceTime.Value,Date)
+                Me.Adapter.DeleteCommand.Parameters(7).Value = CType(Original_RaceTime.Value,Date).TimeOfDay
             Else
                 Me.Adapter.DeleteCommand.Parameters(6).Value = CType(1,Object)
                 Me.Adapter.DeleteCommand.Parameters(7).Value = Global.System.DBNull.Value
@@ -1334,7 +1334,7 @@ Namespace TEMSDataSetTableAdapters
                 Me.Adapter.InsertCommand.Parameters(2).Value = Global.System.DBNull.Value
             End If
             If (RaceTime.HasValue = true) Then
-                Me.Adapter.InsertCommand.Parameters(3).Value = CType(RaceTime.Value,Date)
+                Me.Adapter.InsertCommand.Parameters(3).Value = CType(RaceTime.Value,Date).TimeOfDay
             Else
                 Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
             End If
@@ -1444,7 +1444,7 @@ Namespace TEMSDataSetTableAdapters
                 Me.Adapter.UpdateCommand.Parameters(2).Value = Global.System.DBNull.Value
             End If
             If (RaceTime.HasValue = true) Then
-                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(RaceTime.Value,Date)
+                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(RaceTime.Value,Date).TimeOfDay
             Else
                 Me.Adapter.UpdateCommand.Parameters(3).Value = Global.System.DBNull.Value
             End If
@@ -1541,7 +1541,7 @@ Namespace TEMSDataSetTableAdapters
             End If
             If (Original_RaceTime.HasValue = true) Then
                 Me.Adapter.UpdateCommand.Parameters(24).Value = CType(0,Object)
-                Me.Adapter.UpdateCommand.Parameters(25).Value = CType(Original_RaceTime.Value,Date)
+                Me.Adapter.UpdateCommand.Parameters(25).Value = CType(Original_RaceTime.Value,Date).TimeOfDay
             Else
                 Me.Adapter.UpdateCommand.Parameters(24).Value = CType(1,Object)
                 Me.Adapter.UpdateCommand.Parameters(25).Value = Global.System.DBNull.Value
