@@ -46,7 +46,7 @@ Public Class TEMSDataSetTests
                                                            r.BreakStart = New TimeSpan(12, 0, 0)
                                                        End Sub)
         Add(Of TEMSDataSet.tblRaceListRow)(ds.tblRaceList, Sub(r)
-                                                               r.RaceListID = 1
+                                                               r.RaceListID1 = 1
                                                                r.CompetitionID = 7
                                                            End Sub)
 

@@ -213,14 +213,14 @@ Public Class TableAdapterTests
         adapter.Insert(1, "Heat", competition, start, Nothing, 3, 1, 2, Nothing, 3, Nothing, tag, "Crew A", "LRC", "Crew B", "KRC", Nothing, Nothing)
         adapter.Insert(3, "Final", competition, start.AddHours(2), Nothing, 3, Nothing, Nothing, Nothing, Nothing, Nothing, tag, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         adapter.Fill(ds.tblRaceList)
-        Dim rows = Mine(Of TEMSDataSet.tblRaceListRow)(ds.tblRaceList, $"Notes = '{tag}'", "RaceNo")
+        Dim rows = Mine(Of TEMSDataSet.tblRaceListRow)(ds.tblRaceList, $"Notes = '{tag}'", "RaceNo1")
         Assert.Equal({"Heat", "Final"}, rows.Select(Function(r) r.RaceType))
         Assert.Equal(New TimeSpan(9, 0, 0), rows(0).RaceTime)
 
         rows(0).CrewNoWin = 2
         rows(0)("CrewNameWin") = "Crew B"
         Assert.Equal(1, adapter.Update(ds.tblRaceList))
-        Assert.Equal(1, adapter.Delete(3, "Final", competition, start.AddHours(2), Nothing, 3, Nothing, Nothing, Nothing, Nothing, Nothing, tag, CUInt(rows(1).RaceListID), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing))
+        Assert.Equal(1, adapter.Delete(3, "Final", competition, start.AddHours(2), Nothing, 3, Nothing, Nothing, Nothing, Nothing, Nothing, tag, rows(1).RaceListID1, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing))
 
         Dim stored = Assert.Single(Mine(Of TEMSDataSet.tblRaceListRow)(adapter.GetData(), $"Notes = '{tag}'"))
         Assert.Equal(Of Object)("Crew B", stored("CrewNameWin"))

@@ -4070,12 +4070,13 @@ Partial Public Class TEMSDataSet
             MyBase.Columns.Add(Me.columnCrewNameWin)
             Me.columnCrewClubWin = New Global.System.Data.DataColumn("CrewClubWin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCrewClubWin)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnRaceListID}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnRaceListID1}, true))
             Me.columnRaceListID.AutoIncrement = true
             Me.columnRaceListID.AutoIncrementSeed = -1
             Me.columnRaceListID.AutoIncrementStep = -1
             Me.columnRaceListID.AllowDBNull = false
-            Me.columnRaceListID.Unique = true
+            Me.columnRaceListID1.AllowDBNull = false
+            Me.columnRaceListID1.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
