@@ -310,12 +310,16 @@ SELECT S.CrewID, S.OrigBowNo, S.BowNo, S.MembershipNoS, S.ARACrewIDS
 FROM tblSeats S
 WHERE S.OrigBowNo <> S.BowNo;
 
--- Crews counted by event and by status.
+-- Crews counted by event: those neither withdrawn, scratched, refunded nor rejected.
+-- OARAAccepted: every crew counted is accepted.
 CREATE OR REPLACE VIEW qryCrewCount AS
-SELECT MAX(CL.ARACrewIDCL) AS ARACrewIDCL, CL.CompetitionID, CL.EventIdentifier, CL.Withdrawn, CL.Scratched,
-  CL.OARAAccepted, CL.Refunded, CL.Rejected, COUNT(CL.CrewListID) AS CrewCount
+SELECT MAX(CL.ARACrewIDCL) AS ARACrewIDCL, CL.CompetitionID, CL.EventIdentifier, MAX(CL.Withdrawn) AS Withdrawn,
+  MAX(CL.Scratched) AS Scratched, MIN(CL.OARAAccepted) AS OARAAccepted, MAX(CL.Refunded) AS Refunded,
+  MAX(CL.Rejected) AS Rejected, COUNT(CL.CrewListID) AS CrewCount
 FROM tblCrewList CL
-GROUP BY CL.CompetitionID, CL.EventIdentifier, CL.Withdrawn, CL.Scratched, CL.OARAAccepted, CL.Refunded, CL.Rejected;
+WHERE NOT IFNULL(CL.Withdrawn, 0) AND NOT IFNULL(CL.Scratched, 0) AND NOT IFNULL(CL.Refunded, 0)
+  AND NOT IFNULL(CL.Rejected, 0)
+GROUP BY CL.CompetitionID, CL.EventIdentifier;
 
 -- Events with the number of crews entered in them (withdrawn and scratched crews left out).
 CREATE OR REPLACE VIEW qryEntriesCrewCount AS
@@ -446,7 +450,8 @@ LEFT JOIN (
 ) SUMS ON SUMS.CrewID = CL.CrewListID;
 
 -- Crews that have no opposition: the only crew, neither withdrawn nor scratched, in its
--- event; with the crew's sums over its competitors, its administrator and competition.
+-- event; with the crew's sums over its competitors, the administrator who submitted it
+-- (crews without one are left out) and its competition.
 -- EntrySec: the administrator belongs to the crew's submitting club.
 CREATE OR REPLACE VIEW qryNoOppo AS
 SELECT CL.crewrnd, CL.CrewListID AS CrewListIDCC, CL.ARACrewIDCL AS ARACrewIDCLCC, CL.ARACrewName,
@@ -485,12 +490,13 @@ LEFT JOIN (
   LEFT JOIN tblCompetitions C2 ON C2.ID = CL2.CompetitionID
   GROUP BY S2.CrewID
 ) SUMS ON SUMS.CrewID = CL.CrewListID
-LEFT JOIN tblSAContact SA ON SA.SAContactID = CL.SAID
+JOIN tblSAContact SA ON SA.SAContactID = CL.SAID
 LEFT JOIN tblCompetitions C ON C.ID = CL.CompetitionID
 WHERE NOT IFNULL(CL.Withdrawn, 0) AND NOT IFNULL(CL.Scratched, 0);
 
--- Competitors entered in more than one crew of a competition, one row for each of their
--- crews, with the first and last race of that crew and the time between them.
+-- Competitors entered in more than one crew of a competition (withdrawn and scratched
+-- crews left out), one row for each of their crews, with the first and last race of that
+-- crew and the time between them.
 CREATE OR REPLACE VIEW qryDoubling1 AS
 SELECT M.MemberLastName, M.MemberFirstName, CB.ClubName AS MembersClubName, D.TotalEvents,
   CL.CrewListID, CL.CompetitionID, CL.CrewNo, R.MinTime, R.MaxTime, R.FirstRaceNo, R.LastRaceNo,
@@ -502,6 +508,7 @@ JOIN (
   SELECT S2.MembershipNoS, CL2.CompetitionID, COUNT(DISTINCT CL2.CrewListID) AS TotalEvents
   FROM tblSeats S2
   JOIN tblCrewList CL2 ON CL2.CrewListID = S2.CrewID
+  WHERE NOT IFNULL(CL2.Withdrawn, 0) AND NOT IFNULL(CL2.Scratched, 0)
   GROUP BY S2.MembershipNoS, CL2.CompetitionID
   HAVING COUNT(DISTINCT CL2.CrewListID) > 1
 ) D ON D.MembershipNoS = S.MembershipNoS AND D.CompetitionID = CL.CompetitionID
@@ -515,7 +522,8 @@ LEFT JOIN (
   FROM tblCrewList CL3
   JOIN tblRaceList RL ON RL.CompetitionID = CL3.CompetitionID AND CL3.CrewNo IN (RL.CrewNo1, RL.CrewNo2)
   GROUP BY CL3.CrewListID
-) R ON R.CrewListID = CL.CrewListID;
+) R ON R.CrewListID = CL.CrewListID
+WHERE NOT IFNULL(CL.Withdrawn, 0) AND NOT IFNULL(CL.Scratched, 0);
 
 -- Each crew with its event.
 CREATE OR REPLACE VIEW qryCrewEvent AS

@@ -1810,7 +1810,9 @@ Partial Public Class TEMSDataSet
             MyBase.Columns.Add(Me.columnPaymentType)
             Me.columnCrewBoatName = New Global.System.Data.DataColumn("CrewBoatName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCrewBoatName)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnImportID}, true))
             Me.columnImportID.AllowDBNull = false
+            Me.columnImportID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
