@@ -54,18 +54,18 @@ Public Class TableAdapterTests
     Public Sub tblCrewList_InsertFillUpdateDelete()
         Dim tag = NewTag(), adapter As New tblCrewListTableAdapter(), ds As New TEMSDataSet()
         Dim day As New Date(2027, 4, 3)
-        adapter.Insert(1, 10, tag, 9, "W1x", "W1x", "LRC", day, 1, Nothing, 0, 0, 1, 0, 0, 0, Nothing, 0, Nothing, 12.5, Nothing, Nothing, 1)
-        adapter.Insert(2, 11, tag, 9, "M2x", "M2x", "LRC", day, 0, Nothing, 0, 0, 1, 0, 0, 0, Nothing, 0, Nothing, 20.0, Nothing, Nothing, 2)
+        adapter.Insert(1, 10, tag, 9, tag & "1", tag & "1", "LRC", day, 1, Nothing, 0, 0, 1, 0, 0, 0, Nothing, 0, Nothing, 12.5, Nothing, Nothing, 1)
+        adapter.Insert(2, 11, tag, 9, tag & "2", tag & "2", "LRC", day, 0, Nothing, 0, 0, 1, 0, 0, 0, Nothing, 0, Nothing, 20.0, Nothing, Nothing, 2)
         adapter.Fill(ds.tblCrewList)
         Dim rows = Mine(Of TEMSDataSet.tblCrewListRow)(ds.tblCrewList, $"ARACrewName = '{tag}'", "CrewNo")
-        Assert.Equal({"W1x", "M2x"}, rows.Select(Function(r) r.EventIdentifier))
+        Assert.Equal({tag & "1", tag & "2"}, rows.Select(Function(r) r.EventIdentifier))
         Assert.Equal(1UL, rows(0).Paid)
         Assert.True(rows(0).IsPaidDateNull())
 
         rows(0).Withdrawn = 1
         rows(0).CrewNotes = "withdrawn by club"
         Assert.Equal(1, adapter.Update(ds.tblCrewList))
-        Assert.Equal(1, adapter.Delete(2, rows(1).CrewListID, 11, tag, 9, "M2x", "M2x", "LRC", day, 0, Nothing, 0, 0, 1, 0, 0, 0, Nothing, 0, Nothing, 20.0, Nothing, Nothing, 2))
+        Assert.Equal(1, adapter.Delete(2, rows(1).CrewListID, 11, tag, 9, tag & "2", tag & "2", "LRC", day, 0, Nothing, 0, 0, 1, 0, 0, 0, Nothing, 0, Nothing, 20.0, Nothing, Nothing, 2))
 
         Dim stored = Assert.Single(Mine(Of TEMSDataSet.tblCrewListRow)(adapter.GetData(), $"ARACrewName = '{tag}'"))
         Assert.Equal(1UL, stored.Withdrawn)
