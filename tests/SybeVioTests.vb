@@ -3,10 +3,6 @@ Imports EvlaZo.SybeVioTableAdapters
 ' Jobs 35-37: the dataset SybeVio and its three adapters, against the web database.
 Public Class SybeVioTests
 
-    Private Shared Function NewTag() As String
-        Return Guid.NewGuid().ToString("N").Substring(0, 12)
-    End Function
-
     <Fact>
     Public Sub xtblCompetitions_InsertFillUpdateDelete()
         Dim tag = NewTag()

@@ -177,7 +177,7 @@ Public Class ViewAdapterTests
         Dim r As New Regatta()
         Dim adapter As New qryRaceScheduleTableAdapter(), ds As New TEMSDataSet()
         adapter.Fill(ds.qryRaceSchedule)
-        Dim rows = ds.qryRaceSchedule.Select(r.Mine).Cast(Of TEMSDataSet.qryRaceScheduleRow)().ToArray()
+        Dim rows = Mine(Of TEMSDataSet.qryRaceScheduleRow)(ds.qryRaceSchedule, r.Mine)
         Assert.Equal({1, 2, 3}, rows.Select(Function(x) x.RaceNo))
         Assert.Equal(r.Tag & " Rowing Club", rows(0).NameToClub1)
         Assert.True(rows(1).IsNameToClub2Null())
