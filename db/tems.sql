@@ -1,9 +1,10 @@
 -- The TEMS database that the connection string EvlaZoConnectionString names:
 -- the tables the adapters write and the views they read.
+-- A text column takes the length that the typed DataTables give it where they give one.
 
 CREATE TABLE IF NOT EXISTS tblCompetitions (
   ID INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  competition VARCHAR(255) NULL,
+  competition VARCHAR(45) NULL,
   competitiondate DATE NULL,
   CompetitionYear SMALLINT NULL,
   ScheduleCreated BIT(1) NULL,
@@ -19,14 +20,14 @@ CREATE TABLE IF NOT EXISTS tblCompetitions (
 
 CREATE TABLE IF NOT EXISTS tblClubList (
   ClubListID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  ClubIndex VARCHAR(10) NULL,
+  ClubIndex VARCHAR(5) NULL,
   ClubName VARCHAR(45) NULL
 );
 
 CREATE TABLE IF NOT EXISTS tblCompetitionClubs (
   CompClubID INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY,
   CompetitionIDCC INT UNSIGNED NULL,
-  ClubIndex VARCHAR(10) NULL
+  ClubIndex VARCHAR(5) NULL
 );
 
 CREATE TABLE IF NOT EXISTS tblEventList (
@@ -81,7 +82,7 @@ CREATE TABLE IF NOT EXISTS tblCrewList (
   Composite BIT(1) NULL,
   CrewNotes VARCHAR(255) NULL,
   Registered BIT(1) NULL,
-  CrewStr VARCHAR(255) NULL,
+  CrewStr VARCHAR(45) NULL,
   CrewCost DOUBLE NULL,
   SAID INT NULL,
   EMID INT NULL,
@@ -125,7 +126,7 @@ CREATE TABLE IF NOT EXISTS tblSAContact (
   SAEmail VARCHAR(45) NULL,
   SAHome VARCHAR(45) NULL,
   SAWork VARCHAR(45) NULL,
-  ClubIndexSAC VARCHAR(10) NULL
+  ClubIndexSAC VARCHAR(5) NULL
 );
 
 CREATE TABLE IF NOT EXISTS tblBreaks (
@@ -217,11 +218,11 @@ CREATE TABLE IF NOT EXISTS tblImport (
   ARACrewStatus VARCHAR(20) NULL,
   Lightweight BIT(1) NULL,
   BespokeClassification VARCHAR(45) NULL,
-  BoatName VARCHAR(45) NULL,
+  BoatName VARCHAR(8) NULL,
   AllowQualify BIT(1) NULL,
   EventIdentifier VARCHAR(15) NULL,
   SubmittingClub VARCHAR(45) NULL,
-  SubmittingClubIndex VARCHAR(10) NULL,
+  SubmittingClubIndex VARCHAR(8) NULL,
   ARACrewID INT UNSIGNED NULL,
   ARACrewName VARCHAR(45) NULL,
   CrewPriority INT NULL,
@@ -230,12 +231,12 @@ CREATE TABLE IF NOT EXISTS tblImport (
   FirstNames VARCHAR(45) NULL,
   DofB DATE NULL,
   Weight INT UNSIGNED NULL,
-  RowingPoints VARCHAR(10) NULL,
-  ScullingPoints VARCHAR(10) NULL,
+  RowingPoints VARCHAR(4) NULL,
+  ScullingPoints VARCHAR(4) NULL,
   Cox BIT(1) NULL,
-  MembershipNo VARCHAR(45) NULL,
+  MembershipNo VARCHAR(20) NULL,
   MembersClub VARCHAR(45) NULL,
-  MembersClubIndex VARCHAR(10) NULL,
+  MembersClubIndex VARCHAR(8) NULL,
   DateSubmitted DATE NULL,
   Paid BIT(1) NULL,
   PaidDate DATE NULL,
@@ -254,7 +255,7 @@ CREATE TABLE IF NOT EXISTS tblImport (
   SubmittingOARAAdministratorEmail VARCHAR(45) NULL,
   Coach VARCHAR(45) NULL,
   BoatingPermissionClub VARCHAR(45) NULL,
-  BoatingPermissionClubIndex VARCHAR(10) NULL,
+  BoatingPermissionClubIndex VARCHAR(8) NULL,
   Composite BIT(1) NULL,
   CrewNotes VARCHAR(255) NULL,
   RowingPointsNo INT UNSIGNED NULL,
@@ -389,7 +390,8 @@ FROM tblSeats S
 LEFT JOIN tblMembership MS ON MS.MembershipNoFull = S.MembershipNoS
 LEFT JOIN tblMembers M ON M.ID = MS.MembershipID;
 
--- Seats with their competitor, the competitor's ages in the competition's year and club.
+-- Seats with their competitor, the competitor's ages in the competition's year and club:
+-- the crew's SubmittingClub is a club's name, its index and name are those of tblClubList.
 -- MastersAge: the age reached in the competition's year; JuniorAge: the age on its day.
 CREATE OR REPLACE VIEW qrySeatsCompetitors AS
 SELECT S.ARACrewIDS, S.CrewID, S.OrigBowNo AS OrigBowno, S.BowNo, C.CompetitionYear AS competitionyear,
@@ -397,16 +399,17 @@ SELECT S.ARACrewIDS, S.CrewID, S.OrigBowNo AS OrigBowno, S.BowNo, C.CompetitionY
   M.RowingPointsNo, MS.ID, MS.MembershipID, MS.MembershipNoFull, MS.ExpiryYear, MS.ExpiryMonth,
   C.CompetitionYear - YEAR(M.MemberDOB) AS MastersAge,
   TIMESTAMPDIFF(YEAR, M.MemberDOB, C.competitiondate) AS JuniorAge,
-  CL.SubmittingClub AS MembersClubIndex, CB.ClubName AS MembersClubName
+  CB.ClubIndex AS MembersClubIndex, CB.ClubName AS MembersClubName
 FROM tblSeats S
 JOIN tblCrewList CL ON CL.CrewListID = S.CrewID
 JOIN tblMembership MS ON MS.MembershipNoFull = S.MembershipNoS
 JOIN tblMembers M ON M.ID = MS.MembershipID
 LEFT JOIN tblCompetitions C ON C.ID = CL.CompetitionID
-LEFT JOIN tblClubList CB ON CB.ClubIndex = CL.SubmittingClub;
+LEFT JOIN tblClubList CB ON CB.ClubName = CL.SubmittingClub;
 
 -- Each competitor of each crew with the crew's details, contacts, competition and the
--- sums, averages, minimums and maximums over the crew's competitors.
+-- sums, averages, minimums and maximums over the crew's competitors; the club as in
+-- qrySeatsCompetitors.
 -- AllJuniors: every competitor under 19; AllMasters: every competitor 27 or over in the
 -- year; SeniorAge: neither.
 CREATE OR REPLACE VIEW qryCrewSummary AS
@@ -426,13 +429,13 @@ SELECT CL.crewrnd, CL.CrewListID, CL.ARACrewIDCL, CL.ARACrewName, CL.Competition
   M.RowingPointsNo, MS.ID, MS.MembershipID, MS.MembershipNoFull, MS.ExpiryYear, MS.ExpiryMonth,
   C.CompetitionYear - YEAR(M.MemberDOB) AS MastersAge,
   TIMESTAMPDIFF(YEAR, M.MemberDOB, C.competitiondate) AS JuniorAge,
-  CL.SubmittingClub AS MembersClubIndex, CB.ClubName AS MembersClubName
+  CB.ClubIndex AS MembersClubIndex, CB.ClubName AS MembersClubName
 FROM tblCrewList CL
 JOIN tblSeats S ON S.CrewID = CL.CrewListID
 JOIN tblMembership MS ON MS.MembershipNoFull = S.MembershipNoS
 JOIN tblMembers M ON M.ID = MS.MembershipID
 LEFT JOIN tblCompetitions C ON C.ID = CL.CompetitionID
-LEFT JOIN tblClubList CB ON CB.ClubIndex = CL.SubmittingClub
+LEFT JOIN tblClubList CB ON CB.ClubName = CL.SubmittingClub
 LEFT JOIN tblSAContact SA ON SA.SAContactID = CL.SAID
 LEFT JOIN tblSAContact EM ON EM.SAContactID = CL.EMID
 LEFT JOIN (
@@ -452,7 +455,8 @@ LEFT JOIN (
 -- Crews that have no opposition: the only crew, neither withdrawn nor scratched, in its
 -- event; with the crew's sums over its competitors, the administrator who submitted it
 -- (crews without one are left out) and its competition.
--- EntrySec: the administrator belongs to the crew's submitting club.
+-- EntrySec: the administrator's club index is that of the club in tblClubList named by
+-- the crew's SubmittingClub.
 CREATE OR REPLACE VIEW qryNoOppo AS
 SELECT CL.crewrnd, CL.CrewListID AS CrewListIDCC, CL.ARACrewIDCL AS ARACrewIDCLCC, CL.ARACrewName,
   CL.CompetitionID, CL.EventIdentifier AS EventIdentifierCC, CL.OriginalEventIdentifier, CL.SubmittingClub,
@@ -466,7 +470,7 @@ SELECT CL.crewrnd, CL.CrewListID AS CrewListIDCC, CL.ARACrewIDCL AS ARACrewIDCLC
   IFNULL(SUMS.MaxOfJuniorAge >= 19 AND SUMS.MinOfMastersAge < 27, 0) AS SeniorAge,
   SUMS.MastersAge, SUMS.MaxOfJuniorAge AS JuniorAge,
   SA.SAContactID, SA.CompetitionID AS CompetitionIDSA, SA.SAName, SA.SAMobile, SA.SAEmail, SA.SAHome,
-  SA.SAWork, SA.ClubIndexSAC, SA.ClubIndexSAC = CL.SubmittingClub AS EntrySec,
+  SA.SAWork, SA.ClubIndexSAC, SA.ClubIndexSAC = CB.ClubIndex AS EntrySec,
   C.competition, C.competitiondate AS CompetitionDate
 FROM tblCrewList CL
 JOIN (
@@ -491,12 +495,14 @@ LEFT JOIN (
   GROUP BY S2.CrewID
 ) SUMS ON SUMS.CrewID = CL.CrewListID
 JOIN tblSAContact SA ON SA.SAContactID = CL.SAID
+LEFT JOIN tblClubList CB ON CB.ClubName = CL.SubmittingClub
 LEFT JOIN tblCompetitions C ON C.ID = CL.CompetitionID
 WHERE NOT IFNULL(CL.Withdrawn, 0) AND NOT IFNULL(CL.Scratched, 0);
 
 -- Competitors entered in more than one crew of a competition (withdrawn and scratched
 -- crews left out), one row for each of their crews, with the first and last race of that
--- crew and the time between them.
+-- crew and the time between them; MembersClubName: the club in tblClubList named by the
+-- crew's SubmittingClub.
 CREATE OR REPLACE VIEW qryDoubling1 AS
 SELECT M.MemberLastName, M.MemberFirstName, CB.ClubName AS MembersClubName, D.TotalEvents,
   CL.CrewListID, CL.CompetitionID, CL.CrewNo, R.MinTime, R.MaxTime, R.FirstRaceNo, R.LastRaceNo,
@@ -514,7 +520,7 @@ JOIN (
 ) D ON D.MembershipNoS = S.MembershipNoS AND D.CompetitionID = CL.CompetitionID
 LEFT JOIN tblMembership MS ON MS.MembershipNoFull = S.MembershipNoS
 LEFT JOIN tblMembers M ON M.ID = MS.MembershipID
-LEFT JOIN tblClubList CB ON CB.ClubIndex = CL.SubmittingClub
+LEFT JOIN tblClubList CB ON CB.ClubName = CL.SubmittingClub
 LEFT JOIN tblCompetitions C ON C.ID = CL.CompetitionID
 LEFT JOIN (
   SELECT CL3.CrewListID, MIN(RL.RaceTime) AS MinTime, MAX(RL.RaceTime) AS MaxTime,

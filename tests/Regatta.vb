@@ -3,10 +3,11 @@ Imports EvlaZo.TEMSDataSetTableAdapters
 ' A competition of its own, written through the table adapters, for the tests of the views:
 ' event 1 has one crew (no opposition), event 2 two crews and a withdrawn one, event 3 none.
 ' Ann rows in crews 1 and 2 (doubling); Dee took bow 2 in crew 3, entered at bow 1 (a sub).
-' Crew 2 was submitted by a second administrator.
+' Crew 2 was submitted by a second administrator. A crew's SubmittingClub is its club's name.
 Friend Class Regatta
     Public ReadOnly Tag As String = NewTag()
     Public ReadOnly Club As String = Tag.Substring(0, 5)
+    Public ReadOnly ClubName As String = Tag & " Rowing Club"
     Public ReadOnly Day As New Date(2027, 6, 5)
     Public CompetitionID As UInteger
     Public Event1, Event2, Event3, SponsorID, TrophyID As UInteger
@@ -17,7 +18,7 @@ Friend Class Regatta
         Dim competitions As New tblCompetitionsTableAdapter()
         competitions.Insert(Tag, Day, 2027, 0, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         CompetitionID = CUInt(competitions.GetData().Select($"competition = '{Tag}'")(0)("ID"))
-        Call New tblClubListTableAdapter().Insert(Club, Tag & " Rowing Club")
+        Call New tblClubListTableAdapter().Insert(Club, ClubName)
 
         Dim sponsors As New tblSponsorsTableAdapter(), trophies As New tblTrophiesTableAdapter()
         sponsors.Insert(Tag, "0800", Nothing, Nothing, Nothing, 2027)
@@ -49,7 +50,7 @@ Friend Class Regatta
 
         Dim crews As New tblCrewListTableAdapter()
         For n = 1 To 4
-            crews.Insert(n, CUInt(100 + n), $"{Tag} crew {n}", CompetitionID, Tag & If(n = 1, 1, 2), Nothing, Club, Day, 1, Nothing, If(n = 4, 1UL, 0UL), 0, 1, 0, 0, 0, Nothing, 0, Nothing, 10.0, If(n = 2, SAContactID2, SAContactID), SAContactID, n)
+            crews.Insert(n, CUInt(100 + n), $"{Tag} crew {n}", CompetitionID, Tag & If(n = 1, 1, 2), Nothing, ClubName, Day, 1, Nothing, If(n = 4, 1UL, 0UL), 0, 1, 0, 0, 0, Nothing, 0, Nothing, 10.0, If(n = 2, SAContactID2, SAContactID), SAContactID, n)
         Next
         Dim crewRows = crews.GetData().Select($"CompetitionID = {CompetitionID}", "CrewNo")
         Crew1 = CInt(crewRows(0)("CrewListID")) : Crew2 = CInt(crewRows(1)("CrewListID"))

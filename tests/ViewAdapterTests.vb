@@ -77,9 +77,13 @@ Public Class ViewAdapterTests
     <Fact>
     Public Sub qryNoOppo_ReadsTheOnlyCrewOfAnEvent()
         Dim r As New Regatta()
+        Call New tblCrewListTableAdapter().Insert(5, 105, r.Tag & " crew 5", r.CompetitionID, r.Tag & "3", Nothing, "No such club", r.Day, 1, Nothing, 0, 0, 1, 0, 0, 0, Nothing, 0, Nothing, 10.0, r.SAContactID, r.SAContactID, 5)
         Dim ds As New TEMSDataSet()
         Call New qryNoOppoTableAdapter().Fill(ds.qryNoOppo)
-        Dim row = Assert.Single(Mine(Of TEMSDataSet.qryNoOppoRow)(ds.qryNoOppo, r.Mine))
+        Dim rows = Mine(Of TEMSDataSet.qryNoOppoRow)(ds.qryNoOppo, r.Mine, "CrewNo")
+        Assert.Equal({r.SAContactID, r.SAContactID}, rows.Select(Function(x) x.SAContactID))
+        Assert.True(rows(1).IsNull("EntrySec"))
+        Dim row = rows(0)
         Assert.Equal(r.Crew1, row.CrewListIDCC)
         Assert.Equal(1L, row.CrewCount)
         Assert.Equal(10D, row.SumOfRowingPointsNo)
@@ -96,7 +100,8 @@ Public Class ViewAdapterTests
         Assert.Equal(Of Object)("Bea", bea("MemberFirstName"))
         Assert.Equal(17L, bea("MastersAge"))
         Assert.Equal(16L, bea("JuniorAge"))
-        Assert.Equal(Of Object)(r.Tag & " Rowing Club", bea("MembersClubName"))
+        Assert.Equal(Of Object)(r.ClubName, bea("MembersClubName"))
+        Assert.Equal(Of Object)(r.Club, bea("MembersClubIndex"))
     End Sub
 
     <Fact>
@@ -110,6 +115,7 @@ Public Class ViewAdapterTests
         Assert.Equal(27D, rows(1).AvgOfMastersAge)
         Assert.Equal(16L, rows(1).MinOfJuniorAge)
         Assert.Equal({0L, 0L, 1L}, {rows(1).AllJuniors, rows(1).AllMasters, rows(1).SeniorAge})
+        Assert.Equal({r.Club, r.ClubName}, {rows(1).MembersClubIndex, rows(1).MembersClubName})
     End Sub
 
     <Fact>
@@ -118,6 +124,7 @@ Public Class ViewAdapterTests
         Dim rows = New qryDoubling1TableAdapter().GetData().Select($"MemberLastName = '{r.Tag}'", "CrewNo")
         Assert.Equal({"Ann", "Ann"}, rows.Select(Function(x) x("MemberFirstName").ToString()))
         Assert.Equal(2L, rows(0)("TotalEvents"))
+        Assert.Equal(Of Object)(r.ClubName, rows(0)("MembersClubName"))
         Assert.Equal(New TimeSpan(10, 0, 0), rows(1)("MinTime"))
         Assert.Equal(New TimeSpan(1, 0, 0), rows(1)("TimeDiff"))
         Assert.Equal(60L, rows(1)("TimeInt"))

@@ -195,7 +195,6 @@ Partial Public Class TEMSDataSet
             MyBase.Columns.Add(Me.columncompetition)
             Me.columnCompetitionDate = New Global.System.Data.DataColumn("CompetitionDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCompetitionDate)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSAContactID}, false))
             Me.columnCrewListIDCC.AllowDBNull = false
             Me.columnARACrewName.MaxLength = 45
             Me.columnEventIdentifierCC.MaxLength = 15
@@ -217,7 +216,6 @@ Partial Public Class TEMSDataSet
             Me.columnSAContactID.AutoIncrement = true
             Me.columnSAContactID.AutoIncrementSeed = -1
             Me.columnSAContactID.AutoIncrementStep = -1
-            Me.columnSAContactID.Unique = true
             Me.columnSAName.MaxLength = 45
             Me.columnSAMobile.MaxLength = 45
             Me.columnSAEmail.MaxLength = 45

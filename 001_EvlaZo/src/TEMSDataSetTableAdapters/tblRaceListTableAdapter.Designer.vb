@@ -1149,7 +1149,7 @@ Namespace TEMSDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
         Public Overloads Overridable Function Update(ByVal dataSet As TEMSDataSet) As Integer
-            Return Me.Adapter.Update(dataSet, "tblRaceList")
+            Return Me.Adapter.Update(dataSet.tblRaceList)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
