@@ -6,6 +6,11 @@ Friend Module Db
         Return Guid.NewGuid().ToString("N").Substring(0, 8)
     End Function
 
+    ' A club index no other test writes: ClubIndex holds five characters.
+    Function NewClubIndex() As String
+        Return NewTag().Substring(0, 5)
+    End Function
+
     ' The rows of a table that a filter selects, in the given order, as typed rows.
     Function Mine(Of TRow As DataRow)(table As DataTable, filter As String, Optional sort As String = "") As TRow()
         Return table.Select(filter, sort).Cast(Of TRow)().ToArray()

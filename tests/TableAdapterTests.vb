@@ -16,7 +16,7 @@ Public Class TableAdapterTests
 
     <Fact>
     Public Sub tblClubList_InsertFillUpdateDelete()
-        Dim tag = NewTag().Substring(0, 5), adapter As New tblClubListTableAdapter(), ds As New TEMSDataSet()
+        Dim tag = NewClubIndex(), adapter As New tblClubListTableAdapter(), ds As New TEMSDataSet()
         adapter.Insert(tag, "Alpha RC")
         adapter.Insert(tag, "Beta RC")
         adapter.Fill(ds.tblClubList)
@@ -34,7 +34,7 @@ Public Class TableAdapterTests
 
     <Fact>
     Public Sub tblCompetitionClubs_InsertFillUpdateDelete()
-        Dim tag = NewTag().Substring(0, 5), adapter As New tblCompetitionClubsTableAdapter(), ds As New TEMSDataSet()
+        Dim tag = NewClubIndex(), adapter As New tblCompetitionClubsTableAdapter(), ds As New TEMSDataSet()
         adapter.Insert(5, tag)
         adapter.Insert(6, tag)
         adapter.Fill(ds.tblCompetitionClubs)
@@ -327,7 +327,7 @@ Public Class TableAdapterTests
     ' it was read is neither overwritten nor deleted, through the table or through Delete.
     <Fact>
     Public Sub StaleRow_UpdateAndDelete_ReportConcurrencyViolation()
-        Dim tag = NewTag().Substring(0, 5), adapter As New tblClubListTableAdapter()
+        Dim tag = NewClubIndex(), adapter As New tblClubListTableAdapter()
         adapter.Insert(tag, "Alpha RC")
         Dim stale = adapter.GetData()
         Dim row = Mine(Of TEMSDataSet.tblClubListRow)(stale, $"ClubIndex = '{tag}'")(0)
@@ -349,7 +349,7 @@ Public Class TableAdapterTests
     ' rows to it and keeps rows not yet saved.
     <Fact>
     Public Sub Fill_ClearsTheTableOnlyWhenClearBeforeFillIsOn()
-        Dim tag = NewTag().Substring(0, 5), adapter As New tblClubListTableAdapter()
+        Dim tag = NewClubIndex(), adapter As New tblClubListTableAdapter()
         adapter.Insert(tag, "Stored RC")
         Dim table As New TEMSDataSet.tblClubListDataTable()
         Dim unsaved = CType(table.NewRow(), TEMSDataSet.tblClubListRow)
