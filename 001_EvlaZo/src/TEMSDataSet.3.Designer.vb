@@ -422,7 +422,7 @@ Partial Public Class TEMSDataSet
         Public Property FinalTime() As Global.System.TimeSpan
             Get
                 Dim value As Object = Me(Me.tableqryEST.FinalTimeColumn)
-                If (value Is Nothing) Then
+                If Global.System.Convert.IsDBNull(value) Then
                     Return Nothing
                 Else
                     Return CType(value,Global.System.TimeSpan)
