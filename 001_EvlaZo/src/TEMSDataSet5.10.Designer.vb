@@ -420,7 +420,7 @@ Partial Public Class TEMSDataSet
         Public Property FinalTime() As System.TimeSpan
             Get
                 Dim value As Object = Me(Me.tableqryEntriesCrewCount.FinalTimeColumn)
-                If (value Is Nothing) Then
+                If (value Is Nothing) OrElse Global.System.Convert.IsDBNull(value) Then
                     Return CType(Nothing,System.TimeSpan)
                 Else
                     Return CType(value,System.TimeSpan)
