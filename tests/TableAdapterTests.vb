@@ -96,7 +96,9 @@ Public Class TableAdapterTests
         Assert.Equal(1L, byCompetition.Select($"EventIdentifierEL = '{tag}1'")(0)("CrewCount"))
         Dim withCrews As New TEMSDataSet.tblEventListDataTable()
         adapter.FillBy(withCrews)
-        Assert.Single(withCrews.Select($"CompetitionID = {competition}"))
+        ' FillBy reads no final time: the row gives the default.
+        Dim withCrew As TEMSDataSet.tblEventListRow = Assert.Single(withCrews.Select($"CompetitionID = {competition}"))
+        Assert.Equal(TimeSpan.Zero, withCrew.FinalTime)
 
         rows(0).EventName = tag & " Single Sculls"
         Assert.Equal(1, adapter.Update(ds.tblEventList))

@@ -527,7 +527,7 @@ Partial Public Class TEMSDataSet
         Public Property FinalTime() As Global.System.TimeSpan
             Get
                 Dim value As Object = Me(Me.tabletblEventList.FinalTimeColumn)
-                If value Is Nothing Then Return New Global.System.TimeSpan
+                If Global.System.Convert.IsDBNull(value) Then Return New Global.System.TimeSpan
                 Return CType(value,Global.System.TimeSpan)
             End Get
             Set
