@@ -520,7 +520,7 @@ Partial Public Class TEMSDataSet
         Public Property FinalTime() As System.TimeSpan
             Get
                 Dim fieldValue As Object = Me(Me.tableqryEntriesCrewCount.FinalTimeColumn)
-                If (fieldValue Is Nothing) Then
+                If (fieldValue Is Nothing) OrElse Global.System.Convert.IsDBNull(fieldValue) Then
                     Return New Global.System.TimeSpan()
                 Else
                     Return CType(fieldValue,System.TimeSpan)
