@@ -329,7 +329,7 @@ Partial Public Class TEMSDataSet
         Public Property FinalTime() As System.TimeSpan
             Get
                 Dim Value As Object = Me(Me.tableqryESTDraw.FinalTimeColumn)
-                If (Value Is Nothing) Then
+                If (Value Is Global.System.DBNull.Value) Then
                     Return Nothing
                 Else
                     Return CType(Value,Global.System.TimeSpan)
