@@ -1,6 +1,6 @@
 Imports EvlaZo.SybeVioTableAdapters
 
-' Jobs 35-37: the dataset SybeVio and its three adapters, against the web database.
+' The dataset SybeVio and its three adapters, against the web database.
 Public Class SybeVioTests
 
     <Fact>

@@ -1,7 +1,7 @@
 Imports EvlaZo
 Imports EvlaZo.TEMSDataSetTableAdapters
 
-' Jobs 30-34: the adapters of project EvlaZo.TEMSDataSetTableAdapters (parts 004-006).
+' The adapters of project EvlaZo.TEMSDataSetTableAdapters.
 Public Class TEMSDataSetTableAdaptersTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports EvlaZo
 
-' Job 38: TEMSDataSet holds related rows, reached through the typed rows and the
+' TEMSDataSet holds related rows, reached through the typed rows and the
 ' relations that InitClass builds.
 Public Class TEMSDataSetTests
 

@@ -1,7 +1,7 @@
 Imports EvlaZo
 Imports EvlaZo.TEMSDataSetTableAdapters
 
-' Jobs 1-15: the table adapters of project EvlaZo insert, fill, update and delete rows
+' The table adapters of project EvlaZo insert, fill, update and delete rows
 ' of the TEMS database.
 Public Class TableAdapterTests
 

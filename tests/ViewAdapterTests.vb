@@ -1,7 +1,7 @@
 Imports EvlaZo
 Imports EvlaZo.TEMSDataSetTableAdapters
 
-' Jobs 16-29: the adapters of project EvlaZo that read the views, on a regatta of each
+' The adapters of project EvlaZo that read the views, on a regatta of each
 ' test's own written through the table adapters (see Regatta).
 Public Class ViewAdapterTests
 
